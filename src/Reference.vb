@@ -723,3 +723,1694 @@ Public Class Download_ts_ctmCompletedEventArgs
         End Get
     End Property
 End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_tsmenuCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_tsmenuiCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_tststgCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_tsfsetCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_tasteCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_flavorCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_flavoriCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_outpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_opitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_toutpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_TopitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ts_CtmpointCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_ctmCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_salesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_goodsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_posschCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_stnoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_promoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_supCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_outpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_opitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_sgoodsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_sgitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_inpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_ipitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_tsclasslogCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_ps_adpointCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_outpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_opitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_inpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_ipitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_sgoodsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_sgitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_ctmCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_goodsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_supCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_posschCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_stockCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_salesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_promoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_ps_CtmpointCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_android_ctmCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_android_goodsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_android_supCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_android_outpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_android_opitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Upload_android_opitem1CompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_android_ctmCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_android_goodsCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_android_supCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_android_outpCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Download_android_opitemCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Get_data_countCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Send_sqlcmdCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Get_data_sqlcmdCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class Get_data_sqlcmd1CompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class chkqtyCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class chkbqtyCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class chkpqtyCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class chkApikeyCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class test_if_connectCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    '''<remarks/>
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_ctmCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_ctmCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_tsmenuCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_tsmenuCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_tststgCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_tststgCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_tsfsetCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_tsfsetCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_tasteCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_tasteCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_flavorCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_flavorCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_outpCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_outpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_opitemCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_opitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_salesCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_salesCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ts_posschCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ts_posschCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_ctmCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_ctmCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_tsmenuCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_tsmenuCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_tsmenuiCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_tsmenuiCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_tststgCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_tststgCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_tsfsetCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_tsfsetCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_tasteCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_tasteCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_flavorCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_flavorCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_flavoriCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_flavoriCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_outpCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_outpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_opitemCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_opitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_toutpCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_toutpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_TopitemCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_TopitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ts_CtmpointCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ts_CtmpointCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_ctmCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_ctmCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_salesCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_salesCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_goodsCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_goodsCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_posschCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_posschCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_stnoCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_stnoCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_promoCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_promoCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_supCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_supCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_outpCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_outpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_opitemCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_opitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_sgoodsCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_sgoodsCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_sgitemCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_sgitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_inpCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_inpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_ipitemCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_ipitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_tsclasslogCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_tsclasslogCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_ps_adpointCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_ps_adpointCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_outpCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_outpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_opitemCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_opitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_inpCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_inpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_ipitemCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_ipitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_sgoodsCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_sgoodsCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_sgitemCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_sgitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_ctmCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_ctmCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_goodsCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_goodsCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_supCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_supCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_posschCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_posschCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_stockCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_stockCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_salesCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_salesCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_promoCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_promoCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_ps_CtmpointCompletedEventHandler(ByVal sender As Object, ByVal e As Download_ps_CtmpointCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_android_ctmCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_android_ctmCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_android_goodsCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_android_goodsCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_android_supCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_android_supCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_android_outpCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_android_outpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_android_opitemCompletedEventHandler(ByVal sender As Object, ByVal e As Upload_android_opitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Upload_android_opitem1CompletedEventHandler(ByVal sender As Object, ByVal e As Upload_android_opitem1CompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_android_ctmCompletedEventHandler(ByVal sender As Object, ByVal e As Download_android_ctmCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_android_goodsCompletedEventHandler(ByVal sender As Object, ByVal e As Download_android_goodsCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_android_supCompletedEventHandler(ByVal sender As Object, ByVal e As Download_android_supCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_android_outpCompletedEventHandler(ByVal sender As Object, ByVal e As Download_android_outpCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Download_android_opitemCompletedEventHandler(ByVal sender As Object, ByVal e As Download_android_opitemCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Get_data_countCompletedEventHandler(ByVal sender As Object, ByVal e As Get_data_countCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Send_sqlcmdCompletedEventHandler(ByVal sender As Object, ByVal e As Send_sqlcmdCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Get_data_sqlcmdCompletedEventHandler(ByVal sender As Object, ByVal e As Get_data_sqlcmdCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub Get_data_sqlcmd1CompletedEventHandler(ByVal sender As Object, ByVal e As Get_data_sqlcmd1CompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub chkqtyCompletedEventHandler(ByVal sender As Object, ByVal e As chkqtyCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub chkbqtyCompletedEventHandler(ByVal sender As Object, ByVal e As chkbqtyCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub chkpqtyCompletedEventHandler(ByVal sender As Object, ByVal e As chkpqtyCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub chkApikeyCompletedEventHandler(ByVal sender As Object, ByVal e As chkApikeyCompletedEventArgs)
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3761.0")>  _
+Public Delegate Sub test_if_connectCompletedEventHandler(ByVal sender As Object, ByVal e As test_if_connectCompletedEventArgs)
