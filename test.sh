@@ -4,7 +4,7 @@
 # stops the stand-in whatever the outcome.
 set -euo pipefail
 cd "$(dirname "$0")"
-for project in src/*.vbproj stubs/*/*.vbproj tests/*.vbproj; do
+for project in src/*.vbproj stubs/*/*.vbproj example/*.vbproj tests/*.vbproj; do
     dotnet build "$project" -nologo -v quiet
 done
 work=$(mktemp -d)
