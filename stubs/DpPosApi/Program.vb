@@ -55,11 +55,12 @@ Module Program
 
     Function Answer(operation As XElement) As String
         Dim name = operation.Name.LocalName
-        Dim arg = Function(key As String) If(operation.Elements().FirstOrDefault(
-            Function(e) String.Equals(e.Name.LocalName, key, StringComparison.OrdinalIgnoreCase))?.Value, "")
+        Dim find = Function(key As String) operation.Elements().FirstOrDefault(
+            Function(e) String.Equals(e.Name.LocalName, key, StringComparison.OrdinalIgnoreCase))
+        Dim arg = Function(key As String) If(find(key)?.Value, "")
         Dim kind = If(name.StartsWith("Upload_") OrElse name.StartsWith("Download_"), name.Substring(name.IndexOf("_"c) + 1), name)
         Dim storid = arg("storid"), depid = arg("depid"), pwhere = arg("pwhere")
-        Dim hasCommand = operation.Elements().Any(Function(e) e.Name.LocalName.ToLower() = "csqlcmd")
+        Dim hasCommand = find("cSqlcmd") IsNot Nothing
         Dim payload = operation.Elements().FirstOrDefault(Function(e) PayloadNames.Contains(e.Name.LocalName))
         Dim ofStore = "SELECT * FROM records WHERE kind = @p0 AND storid = @p1 AND depid = @p2" & If(pwhere = "", "", " AND (" & pwhere & ")") & " ORDER BY id"
         Select Case True
