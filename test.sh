@@ -19,7 +19,7 @@ done
 export DPPOSAPI_URL="http://localhost:$port/DpPosApi.asmx"
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: //')
 status=0
-output=$(mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/Debug/net48/garteren.Tests.dll) || status=$?
+output=$(mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" tests/bin/Debug/net48/garteren.Tests.dll -noappdomain) || status=$?
 echo "$output"
 echo "$output" | sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\), Skipped: \([0-9]*\).*/\1 \2 \3 \4/p' |
     awk '{ print "tests: " ($1 - $2 - $3 - $4) " passed, " ($2 + $3) " failed, " $4 " skipped" }'
