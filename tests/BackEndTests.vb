@@ -17,9 +17,41 @@ Public Class BackEndTests
         Return api
     End Function
 
+    ' Stands before the stand-in as a back end that is briefly unavailable: answers the first
+    ' request with 503 and passes the second on to the stand-in.
+    Private Function FlakyFront() As String
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim front = "http://localhost:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        probe.Stop()
+        Dim listener As New Net.HttpListener
+        listener.Prefixes.Add(front)
+        listener.Start()
+        Task.Run(Sub()
+                     Dim first = listener.GetContext()
+                     first.Response.StatusCode = 503
+                     first.Response.Close()
+                     Dim second = listener.GetContext()
+                     Dim body As New IO.MemoryStream
+                     second.Request.InputStream.CopyTo(body)
+                     Using web As New Net.WebClient
+                         web.Headers("Content-Type") = second.Request.ContentType
+                         web.Headers("SOAPAction") = second.Request.Headers("SOAPAction")
+                         Dim answer = web.UploadData(url, body.ToArray())
+                         second.Response.ContentType = web.ResponseHeaders("Content-Type")
+                         second.Response.KeepAlive = False ' else Mono's listener, stopping, writes into the open connection
+                         second.Response.OutputStream.Write(answer, 0, answer.Length)
+                     End Using
+                     second.Response.Close()
+                     listener.Stop()
+                 End Sub)
+        Return front & "DpPosApi.asmx"
+    End Function
+
     <Fact>
     Public Sub ConnectsAndThrowsAfterRetryWhereNothingListens()
         Assert.Equal("OK", pos.test_if_connect(url))
+        Assert.Equal("OK", pos.test_if_connect(FlakyFront()))
         Assert.ThrowsAny(Of Exception)(Function() pos.test_if_connect("http://localhost:1/DpPosApi.asmx"))
     End Sub
 
@@ -31,7 +63,7 @@ Public Class BackEndTests
         Assert.Contains("second", batch)
         Assert.DoesNotContain("first", batch)
 
-        pos.Upload_ts_sales(1, "<sales>receipt-7</sales>", ApiKey, AuthKey, "ts-sales", "d1", url)
+        Assert.Equal("1", pos.Upload_ts_sales(1, "<sales>receipt-7</sales>", ApiKey, AuthKey, "ts-sales", "d1", FlakyFront()))
         Assert.Contains("receipt-7", pos.Download_ts_opitem(1, ApiKey, AuthKey, "ts-sales", "d1",
             "SELECT payload FROM records WHERE kind = 'ts_sales' AND storid = 'ts-sales'", url))
 

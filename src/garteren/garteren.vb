@@ -23,7 +23,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_ctm(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_ctm(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -46,7 +46,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_tsmenu(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_tsmenu(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -67,7 +67,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_tststg(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = garteren.Upload_ts_tststg(contype, apikey, authkey, storid, depid, cSqlcmd)
 
         End Try
 
@@ -89,7 +89,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_taste(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_taste(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -112,7 +112,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_flavor(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_flavor(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -135,7 +135,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_outp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_outp(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -158,7 +158,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_opitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_opitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -181,7 +181,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_sales(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_sales(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -204,7 +204,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ts_possch(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ts_possch(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -225,7 +225,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ts_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -245,7 +245,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_tsmenu(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ts_tsmenu(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -265,7 +265,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_tsmenui(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ts_tsmenui(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -284,7 +284,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_tststg(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ts_tststg(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -304,7 +304,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_tsfset(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ts_tsfset(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -324,7 +324,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_taste(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ts_taste(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -344,7 +344,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_flavor(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ts_flavor(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -364,7 +364,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_flavori(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ts_flavori(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -384,7 +384,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ts_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -404,7 +404,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ts_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -424,7 +424,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_toutp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ts_toutp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -444,7 +444,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_Topitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ts_Topitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -466,7 +466,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ts_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ts_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -488,7 +488,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_ctm(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_ctm(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -507,7 +507,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_sales(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_sales(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -526,7 +526,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_goods(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_goods(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -548,7 +548,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_possch(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_possch(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -570,7 +570,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_stno(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_stno(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -592,7 +592,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_promo(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_promo(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -615,7 +615,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_sup(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_sup(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -637,7 +637,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_outp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_outp(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -659,7 +659,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_opitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_opitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -681,7 +681,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_sgoods(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_sgoods(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -703,7 +703,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_sgitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_sgitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -725,7 +725,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_inp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_inp(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -747,7 +747,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_ipitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_ipitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -769,7 +769,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_tsclasslog(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_tsclasslog(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -791,7 +791,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Upload_ps_adpoint(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = garteren.Upload_ps_adpoint(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -811,7 +811,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -830,7 +830,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ps_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -850,7 +850,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_inp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_inp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -871,7 +871,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_ipitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ps_ipitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -891,7 +891,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_sgoods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_sgoods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -911,7 +911,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_sgitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ps_sgitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -930,7 +930,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -950,7 +950,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_goods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_goods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -970,7 +970,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_sup(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_sup(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -990,7 +990,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_possch(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_possch(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -1010,7 +1010,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_stock(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_stock(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -1029,7 +1029,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_sales(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_sales(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -1048,7 +1048,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_promo(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = garteren.Download_ps_promo(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -1068,7 +1068,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Download_ps_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = garteren.Download_ps_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -1088,7 +1088,7 @@ Public Class garteren
 
             strresult = garteren.Get_data_count(contype, SQLcmd, apikey, authkey, storid, depid)
         Catch ex As Exception
-            garteren.Get_data_count(contype, SQLcmd, apikey, authkey, storid, depid)
+            strresult = garteren.Get_data_count(contype, SQLcmd, apikey, authkey, storid, depid)
         End Try
 
         Return strresult
@@ -1107,7 +1107,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Send_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = garteren.Send_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
         End Try
 
         Return strresult
@@ -1128,7 +1128,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Get_data_sqlcmd1(contype, apikey, authkey, storid, depid, ptable, pmainkey, pwhere, everycount, Looptime)
+            strresult = garteren.Get_data_sqlcmd1(contype, apikey, authkey, storid, depid, ptable, pmainkey, pwhere, everycount, Looptime)
 
         End Try
 
@@ -1150,7 +1150,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.Get_data_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = garteren.Get_data_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
 
         End Try
 
@@ -1170,7 +1170,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.chkpqty(contype, apikey, authkey, storid, depid)
+            strresult = garteren.chkpqty(contype, apikey, authkey, storid, depid)
 
         End Try
 
@@ -1190,7 +1190,7 @@ Public Class garteren
 
         Catch ex As Exception
 
-            garteren.test_if_connect()
+            strresult = garteren.test_if_connect()
 
         End Try
 
