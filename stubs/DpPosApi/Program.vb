@@ -82,7 +82,7 @@ Module Program
                 Return Execute(arg("cSqlcmd")).ToString()
             Case payload IsNot Nothing AndAlso name.StartsWith("Upload_")
                 Execute("INSERT INTO records(kind, storid, depid, contype, payload) VALUES (@p0, @p1, @p2, @p3, @p4)", kind, storid, depid, arg("contype"), payload.Value)
-                Return Query("SELECT id FROM records WHERE kind = @p0 AND storid = @p1 AND depid = @p2", kind, kind, storid, depid).Rows.Count.ToString()
+                Return Query(ofStore, kind, kind, storid, depid).Rows.Count.ToString()
             Case name.StartsWith("Download_android_")
                 Return ToXml(Query(ofStore, kind, kind, storid, depid))
             Case name.StartsWith("Download_") AndAlso arg("everycount") <> ""
