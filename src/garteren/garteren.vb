@@ -12,18 +12,18 @@ Public Class garteren
     Function Upload_ts_ctm(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_ctm(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_ctm(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_ctm(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_ctm(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -35,18 +35,18 @@ Public Class garteren
     Function Upload_ts_tsmenu(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_tsmenu(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_tsmenu(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_tsmenu(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_tsmenu(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -56,18 +56,18 @@ Public Class garteren
 
     Function Upload_ts_tststg(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String,
                           ByVal storid As String, ByVal depid As String, ByVal cSqlcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_tststg(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = api.Upload_ts_tststg(contype, apikey, authkey, storid, depid, cSqlcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_tststg(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = api.Upload_ts_tststg(contype, apikey, authkey, storid, depid, cSqlcmd)
 
         End Try
 
@@ -78,18 +78,18 @@ Public Class garteren
     Function Upload_ts_taste(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_taste(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_taste(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_taste(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_taste(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -101,18 +101,18 @@ Public Class garteren
     Function Upload_ts_flavor(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_flavor(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_flavor(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_flavor(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_flavor(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -124,18 +124,18 @@ Public Class garteren
     Function Upload_ts_outp(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_outp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_outp(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_outp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_outp(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -147,18 +147,18 @@ Public Class garteren
     Function Upload_ts_opitem(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_opitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_opitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_opitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_opitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -170,18 +170,18 @@ Public Class garteren
     Function Upload_ts_sales(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_sales(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_sales(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_sales(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_sales(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -193,18 +193,18 @@ Public Class garteren
     Function Upload_ts_possch(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ts_possch(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_possch(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ts_possch(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ts_possch(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -214,18 +214,18 @@ Public Class garteren
 
     '下载商品分类base64
     Function Download_ts_ctm(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -234,18 +234,18 @@ Public Class garteren
 
     '下载商品主档base64
     Function Download_ts_tsmenu(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_tsmenu(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_tsmenu(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_tsmenu(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_tsmenu(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -254,18 +254,18 @@ Public Class garteren
 
     '下载商品image
     Function Download_ts_tsmenui(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_tsmenui(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_tsmenui(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_tsmenui(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_tsmenui(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -273,18 +273,18 @@ Public Class garteren
     End Function
     '下载库存资料1
     Function Download_ts_tststg(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_tststg(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_tststg(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_tststg(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_tststg(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -293,18 +293,18 @@ Public Class garteren
 
     '下载商品分店设定资料
     Function Download_ts_tsfset(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_tsfset(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_tsfset(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_tsfset(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_tsfset(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -313,18 +313,18 @@ Public Class garteren
 
     '下载口味主档base64
     Function Download_ts_taste(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_taste(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_taste(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_taste(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_taste(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -333,18 +333,18 @@ Public Class garteren
 
     '下载辅助主档base64
     Function Download_ts_flavor(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_flavor(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_flavor(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_flavor(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_flavor(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -353,18 +353,18 @@ Public Class garteren
 
     '下载辅助image base64
     Function Download_ts_flavori(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_flavori(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_flavori(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_flavori(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_flavori(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -373,18 +373,18 @@ Public Class garteren
 
     '下载出餐主档base64
     Function Download_ts_outp(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -393,18 +393,18 @@ Public Class garteren
 
     '下载出餐明细base64
     Function Download_ts_opitem(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -413,18 +413,18 @@ Public Class garteren
 
     '下载堂吃主档base64
     Function Download_ts_toutp(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_toutp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_toutp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_toutp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ts_toutp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -433,18 +433,18 @@ Public Class garteren
 
     '下载堂吃明细base64
     Function Download_ts_topitem(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_Topitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_Topitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_Topitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_Topitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -455,18 +455,18 @@ Public Class garteren
 
     Function Download_ts_Ctmpoint(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String,
                          ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ts_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ts_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ts_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -477,18 +477,18 @@ Public Class garteren
     '---ps------begin-----
 
     Function Upload_ps_ctm(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_ctm(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_ctm(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_ctm(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_ctm(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -496,18 +496,18 @@ Public Class garteren
     End Function
 
     Function Upload_ps_sales(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_sales(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sales(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_sales(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sales(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -515,18 +515,18 @@ Public Class garteren
     End Function
 
     Function Upload_ps_goods(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_goods(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_goods(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_goods(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_goods(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -537,18 +537,18 @@ Public Class garteren
     Function Upload_ps_possch(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_possch(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_possch(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_possch(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_possch(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -559,18 +559,18 @@ Public Class garteren
     Function Upload_ps_stno(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_stno(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_stno(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_stno(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_stno(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -581,18 +581,18 @@ Public Class garteren
     Function Upload_ps_promo(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_promo(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_promo(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_promo(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_promo(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -604,18 +604,18 @@ Public Class garteren
     Function Upload_ps_sup(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_sup(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sup(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_sup(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sup(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -626,18 +626,18 @@ Public Class garteren
     Function Upload_ps_outp(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_outp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_outp(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_outp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_outp(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -648,18 +648,18 @@ Public Class garteren
     Function Upload_ps_opitem(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_opitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_opitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_opitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_opitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -670,18 +670,18 @@ Public Class garteren
     Function Upload_ps_sgoods(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_sgoods(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sgoods(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_sgoods(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sgoods(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -692,18 +692,18 @@ Public Class garteren
     Function Upload_ps_sgitem(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_sgitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sgitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_sgitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_sgitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -714,18 +714,18 @@ Public Class garteren
     Function Upload_ps_inp(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_inp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_inp(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_inp(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_inp(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -736,18 +736,18 @@ Public Class garteren
     Function Upload_ps_ipitem(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_ipitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_ipitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_ipitem(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_ipitem(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -758,18 +758,18 @@ Public Class garteren
     Function Upload_ps_tsclasslog(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_tsclasslog(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_tsclasslog(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_tsclasslog(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_tsclasslog(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -780,18 +780,18 @@ Public Class garteren
     Function Upload_ps_adpoint(ByVal contype As Integer, ByVal ctmxml As String, ByVal apikey As String, ByVal authkey As String,
                               ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Upload_ps_adpoint(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_adpoint(contype, ctmxml, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.Upload_ps_adpoint(contype, ctmxml, apikey, authkey, storid, depid)
+            strresult = api.Upload_ps_adpoint(contype, ctmxml, apikey, authkey, storid, depid)
 
         End Try
 
@@ -800,18 +800,18 @@ Public Class garteren
     End Function
     '下载採购入库主档
     Function Download_ps_outp(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_outp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -819,18 +819,18 @@ Public Class garteren
     End Function
     '下载採购入库明细
     Function Download_ps_opitem(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_opitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -839,18 +839,18 @@ Public Class garteren
     '下载調貨入库主档
     Function Download_ps_inp(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String,
                          ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_inp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_inp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_inp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_inp(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -860,18 +860,18 @@ Public Class garteren
     '下載調貨入库明细
     Function Download_ps_ipitem(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String,
                         ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_ipitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_ipitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_ipitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_ipitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -880,18 +880,18 @@ Public Class garteren
     End Function
     '下载調貨出库主档
     Function Download_ps_sgoods(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_sgoods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_sgoods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_sgoods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_sgoods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -900,18 +900,18 @@ Public Class garteren
     '下載調貨出库明细
     Function Download_ps_sgitem(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String,
                          ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_sgitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_sgitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_sgitem(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_sgitem(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -919,18 +919,18 @@ Public Class garteren
     End Function
     '下载客户资料
     Function Download_ps_ctm(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_ctm(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -939,18 +939,18 @@ Public Class garteren
     End Function
     '下載商品資料
     Function Download_ps_goods(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_goods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_goods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_goods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_goods(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -959,18 +959,18 @@ Public Class garteren
     End Function
     '下載供应商資料
     Function Download_ps_sup(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_sup(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_sup(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_sup(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_sup(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -979,18 +979,18 @@ Public Class garteren
     End Function
     '下載銷售日志
     Function Download_ps_possch(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_possch(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_possch(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_possch(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_possch(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -999,18 +999,18 @@ Public Class garteren
 
     '下載庫存資料
     Function Download_ps_stock(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_stock(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_stock(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_stock(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_stock(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -1018,18 +1018,18 @@ Public Class garteren
     End Function
     '下載銷售nology本
     Function Download_ps_sales(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_sales(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_sales(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_sales(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_sales(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -1037,18 +1037,18 @@ Public Class garteren
     End Function
     '下載促銷資料
     Function Download_ps_promo(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal everycount As Integer, ByVal Looptime As String, ByVal pwhere As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_promo(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_promo(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_promo(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
+            strresult = api.Download_ps_promo(contype, apikey, authkey, storid, depid, everycount, Looptime, pwhere)
 
         End Try
 
@@ -1057,18 +1057,18 @@ Public Class garteren
     '下載客户点数资料
     Function Download_ps_Ctmpoint(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String,
                          ByVal storid As String, ByVal depid As String, ByVal cSQLcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Download_ps_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Download_ps_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
+            strresult = api.Download_ps_Ctmpoint(contype, apikey, authkey, storid, depid, cSQLcmd)
 
         End Try
 
@@ -1079,16 +1079,16 @@ Public Class garteren
     ''---ps------end-----
 
     Function Get_data_count(ByVal contype As Integer, ByVal SQLcmd As String, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Get_data_count(contype, SQLcmd, apikey, authkey, storid, depid)
+            strresult = api.Get_data_count(contype, SQLcmd, apikey, authkey, storid, depid)
         Catch ex As Exception
-            strresult = garteren.Get_data_count(contype, SQLcmd, apikey, authkey, storid, depid)
+            strresult = api.Get_data_count(contype, SQLcmd, apikey, authkey, storid, depid)
         End Try
 
         Return strresult
@@ -1096,18 +1096,18 @@ Public Class garteren
 
     Function Send_sqlcmd(ByVal contype As Integer, ByVal cSqlcmd As String, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Send_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = api.Send_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Send_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = api.Send_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
         End Try
 
         Return strresult
@@ -1117,18 +1117,18 @@ Public Class garteren
              ByVal depid As String, ByVal ptable As String, ByVal pmainkey As String, ByVal pwhere As String, ByVal everycount As Integer,
              ByVal Looptime As String, ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Get_data_sqlcmd1(contype, apikey, authkey, storid, depid, ptable, pmainkey, pwhere, everycount, Looptime)
+            strresult = api.Get_data_sqlcmd1(contype, apikey, authkey, storid, depid, ptable, pmainkey, pwhere, everycount, Looptime)
 
         Catch ex As Exception
 
-            strresult = garteren.Get_data_sqlcmd1(contype, apikey, authkey, storid, depid, ptable, pmainkey, pwhere, everycount, Looptime)
+            strresult = api.Get_data_sqlcmd1(contype, apikey, authkey, storid, depid, ptable, pmainkey, pwhere, everycount, Looptime)
 
         End Try
 
@@ -1139,18 +1139,18 @@ Public Class garteren
 
     Function Get_data_sqlcmd(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String,
                             ByVal cSqlcmd As String, ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.Get_data_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = api.Get_data_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
 
         Catch ex As Exception
 
-            strresult = garteren.Get_data_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
+            strresult = api.Get_data_sqlcmd(contype, apikey, authkey, storid, depid, cSqlcmd)
 
         End Try
 
@@ -1159,18 +1159,18 @@ Public Class garteren
 
     Function chkpqty(ByVal contype As Integer, ByVal apikey As String, ByVal authkey As String, ByVal storid As String, ByVal depid As String,
                             ByVal webserviceurl As String) As String
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.chkpqty(contype, apikey, authkey, storid, depid)
+            strresult = api.chkpqty(contype, apikey, authkey, storid, depid)
 
         Catch ex As Exception
 
-            strresult = garteren.chkpqty(contype, apikey, authkey, storid, depid)
+            strresult = api.chkpqty(contype, apikey, authkey, storid, depid)
 
         End Try
 
@@ -1179,18 +1179,18 @@ Public Class garteren
 
     Function test_if_connect(ByVal webserviceurl As String) As String
 
-        Dim garteren As New alnoviowebapi.DpPosApi
+        Dim api As New alnoviowebapi.DpPosApi
 
-        garteren.Url = webserviceurl
+        api.Url = webserviceurl
 
         Dim strresult As String = ""
         Try
 
-            strresult = garteren.test_if_connect()
+            strresult = api.test_if_connect()
 
         Catch ex As Exception
 
-            strresult = garteren.test_if_connect()
+            strresult = api.test_if_connect()
 
         End Try
 
