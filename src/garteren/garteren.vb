@@ -1,5 +1,4 @@
 Imports garteren.alnoviowebapi
-Imports System.Security.Cryptography
 
 Namespace Global.garteren
 Public Class garteren
@@ -1202,7 +1201,7 @@ Public Class garteren
         Dim strresult As String = ""
         cArrqrcode = cQrcodestr.Split("#"c)
 
-        strresult = cArrqrcode(ncount - 1).ToString.Trim
+        strresult = cArrqrcode(ncount - 1).Trim
 
         Return strresult
 
